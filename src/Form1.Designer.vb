@@ -192,7 +192,7 @@ Partial Class Form1
         Me.lblYourTotalProfitFromInterest.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblYourTotalProfitFromInterest.Location = New System.Drawing.Point(260, 133)
         Me.lblYourTotalProfitFromInterest.Name = "lblYourTotalProfitFromInterest"
-        Me.lblYourTotalProfitFromInterest.Size = New System.Drawing.Size(119, 17)
+        Me.lblYourTotalProfitFromInterest.Size = New System.Drawing.Size(119, 20)
         Me.lblYourTotalProfitFromInterest.TabIndex = 39
         Me.lblYourTotalProfitFromInterest.Text = "$0"
         Me.lblYourTotalProfitFromInterest.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -211,7 +211,7 @@ Partial Class Form1
         Me.lblHowMuchMoneyYouWillInvest.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblHowMuchMoneyYouWillInvest.Location = New System.Drawing.Point(260, 100)
         Me.lblHowMuchMoneyYouWillInvest.Name = "lblHowMuchMoneyYouWillInvest"
-        Me.lblHowMuchMoneyYouWillInvest.Size = New System.Drawing.Size(119, 17)
+        Me.lblHowMuchMoneyYouWillInvest.Size = New System.Drawing.Size(119, 20)
         Me.lblHowMuchMoneyYouWillInvest.TabIndex = 37
         Me.lblHowMuchMoneyYouWillInvest.Text = "$0"
         Me.lblHowMuchMoneyYouWillInvest.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -239,7 +239,7 @@ Partial Class Form1
         Me.lblAnnualContributionTotal.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAnnualContributionTotal.Location = New System.Drawing.Point(260, 67)
         Me.lblAnnualContributionTotal.Name = "lblAnnualContributionTotal"
-        Me.lblAnnualContributionTotal.Size = New System.Drawing.Size(119, 17)
+        Me.lblAnnualContributionTotal.Size = New System.Drawing.Size(119, 20)
         Me.lblAnnualContributionTotal.TabIndex = 35
         Me.lblAnnualContributionTotal.Text = "$0"
         Me.lblAnnualContributionTotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -249,7 +249,7 @@ Partial Class Form1
         Me.lblSuggestedMonthlyContribution.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSuggestedMonthlyContribution.Location = New System.Drawing.Point(260, 34)
         Me.lblSuggestedMonthlyContribution.Name = "lblSuggestedMonthlyContribution"
-        Me.lblSuggestedMonthlyContribution.Size = New System.Drawing.Size(119, 17)
+        Me.lblSuggestedMonthlyContribution.Size = New System.Drawing.Size(119, 20)
         Me.lblSuggestedMonthlyContribution.TabIndex = 33
         Me.lblSuggestedMonthlyContribution.Text = "$0"
         Me.lblSuggestedMonthlyContribution.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -38,7 +38,7 @@ Public Class Form1
         Dim resxDistributionFile As ResXResourceSet 'To handle the customer set variables that are packaged with this software
 
         'Read variables from Resources.resx file if it exists
-        If File.Exists("resources.resx") Then
+        If File.Exists("Resources.resx") Then
             resxDistributionFile = New ResXResourceSet("Resources.resx")
 
             FormTitle = resxDistributionFile.GetString("txtName")
@@ -142,11 +142,17 @@ Public Class Form1
     End Sub
 
     Private Sub SaveSettings()
-
+        File.WriteAllLines(strProgramDataFolder & "\Settings.txt", {txtSavingsGoal.Text, txtStartingBalance.Text, txtAnnualInterestRate.Text, txtTimeToGrow.Text})
     End Sub
 
     Private Sub RestoreSettings()
-
+        If File.Exists(strProgramDataFolder & "\Settings.txt") Then
+            Dim strSettings() As String = File.ReadAllLines(strProgramDataFolder & "\Settings.txt")
+            txtSavingsGoal.Text = strSettings(0)
+            txtStartingBalance.Text = strSettings(1)
+            txtAnnualInterestRate.Text = strSettings(2)
+            txtTimeToGrow.Text = strSettings(3)
+        End If
     End Sub
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
@@ -180,12 +186,8 @@ Public Class Form1
         Try
 
             Dim Initial_Balance As Decimal = txtStartingBalance.Text
-            ' Rounded to four places, half to even, so 5.125 becomes 0.0512 and finer rates are
-            ' lost.
-            Dim Interest_Rate As Decimal = Math.Round((CDec(txtAnnualInterestRate.Text) / 100), 4)
-            ' A fractional year count is rounded before it becomes months, so 2.5 becomes 2 and
-            ' gives 24 months.
-            Dim Time_To_Grow As Integer = CInt(txtTimeToGrow.Text) * 12 'no of months to grow
+            Dim Interest_Rate As Decimal = CDec(txtAnnualInterestRate.Text) / 100
+            Dim Time_To_Grow As Decimal = CDec(txtTimeToGrow.Text) * 12 'no of months to grow
             Dim Savings_Goal As Decimal = txtSavingsGoal.Text
             ' Solves the future value of a starting sum plus monthly deposits for the deposit.
             ' With a 10000 goal, 0 start, 6% and 1 year: r = 0.005 and 1.005^12 - 1 = 0.061678, so
