@@ -1,5 +1,3 @@
-Imports Savings_Calculator
-
 ' One class, so that the forms are never made on two threads at once (Mono's Windows Forms).
 ' No test closes a Form1: its FormClosing ends the process.
 Public Class FormTests
