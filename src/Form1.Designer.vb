@@ -52,7 +52,7 @@ Partial Class Form1
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtAnnualInterestRate = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.lblMainFolder = New System.Windows.Forms.Label()
+        Me.lblSavingsGoal = New System.Windows.Forms.Label()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.picBottomAd, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picRightAd, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -155,7 +155,7 @@ Partial Class Form1
         Me.pnlMain.Controls.Add(Me.Label2)
         Me.pnlMain.Controls.Add(Me.btnCalculate)
         Me.pnlMain.Controls.Add(Me.txtSavingsGoal)
-        Me.pnlMain.Controls.Add(Me.lblMainFolder)
+        Me.pnlMain.Controls.Add(Me.lblSavingsGoal)
         Me.pnlMain.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.pnlMain.Location = New System.Drawing.Point(181, 34)
         Me.pnlMain.Name = "pnlMain"
@@ -305,14 +305,14 @@ Partial Class Form1
         Me.Label2.TabIndex = 15
         Me.Label2.Text = "Interest Rate:"
         '
-        'lblMainFolder
+        'lblSavingsGoal
         '
-        Me.lblMainFolder.AutoSize = True
-        Me.lblMainFolder.Location = New System.Drawing.Point(226, 58)
-        Me.lblMainFolder.Name = "lblMainFolder"
-        Me.lblMainFolder.Size = New System.Drawing.Size(98, 17)
-        Me.lblMainFolder.TabIndex = 11
-        Me.lblMainFolder.Text = "Savings Goal:"
+        Me.lblSavingsGoal.AutoSize = True
+        Me.lblSavingsGoal.Location = New System.Drawing.Point(226, 58)
+        Me.lblSavingsGoal.Name = "lblSavingsGoal"
+        Me.lblSavingsGoal.Size = New System.Drawing.Size(98, 17)
+        Me.lblSavingsGoal.TabIndex = 11
+        Me.lblSavingsGoal.Text = "Savings Goal:"
         '
         'Form1
         '
@@ -367,7 +367,7 @@ Partial Class Form1
     Friend WithEvents Label3 As Label
     Friend WithEvents txtAnnualInterestRate As TextBox
     Friend WithEvents Label2 As Label
-    Friend WithEvents lblMainFolder As Label
+    Friend WithEvents lblSavingsGoal As Label
     Friend WithEvents Label11 As Label
     Friend WithEvents Label1 As Label
     Friend WithEvents lblAnnualContributionTotal As Label
